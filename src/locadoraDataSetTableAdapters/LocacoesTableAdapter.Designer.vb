@@ -415,7 +415,7 @@ Namespace locadoraDataSetTableAdapters
                 End If
             End Try
             If ((returnValue Is Nothing)  _
-                        OrElse (returnValue.GetType Is Global.GetType(Global.System.DBNull))) Then
+                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
                 Return Nothing
             Else
                 Return returnValue
