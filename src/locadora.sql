@@ -15,7 +15,7 @@ CREATE TABLE Clientes (
 
 CREATE TABLE DVDs (
     dvdID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    categoria int CONSTRAINT FK_DVDs_Categorias FOREIGN KEY REFERENCES Categorias (categoriaID),
+    categoria int CONSTRAINT FK_DVDs_Categorias REFERENCES Categorias (categoriaID),
     titulo nvarchar(50),
     preco money,
     quantidade int
@@ -23,8 +23,8 @@ CREATE TABLE DVDs (
 
 CREATE TABLE Locacoes (
     locacaoID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    dvdID int NOT NULL CONSTRAINT FK_Locacoes_DVDs FOREIGN KEY REFERENCES DVDs (dvdID),
-    clienteID int NOT NULL CONSTRAINT FK_Locacoes_Clientes FOREIGN KEY REFERENCES Clientes (clienteID),
+    dvdID int NOT NULL CONSTRAINT FK_Locacoes_DVDs REFERENCES DVDs (dvdID),
+    clienteID int NOT NULL CONSTRAINT FK_Locacoes_Clientes REFERENCES Clientes (clienteID),
     datalocacao datetime,
     datadevolucao datetime,
     preco money
