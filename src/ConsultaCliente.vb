@@ -9,6 +9,9 @@ Public Class ConsultaCliente
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)
+        ' Mono's DataGridView keeps the columns it matched on the first list it saw: bind it again.
+        Me.LocacoesDataGridView.DataSource = Nothing
+        Me.LocacoesDataGridView.DataSource = Me.LocacoesBindingSource
         consultaValorTotal()
     End Sub
     Private Sub consultaValorTotal()
@@ -16,8 +19,7 @@ Public Class ConsultaCliente
         If ClientesBindingSource.Position > -1 Then
             Dim intID As Int32
             ClientesBindingSource.Position = ClientesComboBox.SelectedIndex
-            ' Takes the customer ID as list position plus one, so position 0 queries ID 1.
-            intID = ClientesBindingSource.Position + 1
+            intID = ClientesComboBox.SelectedValue
             Dim locacoesTA As New locadoraDataSetTableAdapters.LocacoesTableAdapter
             lblTotal.Text = FormatCurrency(locacoesTA.getValorTotal(intID), 2)
         End If
@@ -25,6 +27,16 @@ Public Class ConsultaCliente
 
     Private Sub ClientesComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientesComboBox.SelectedIndexChanged
         consultaValorTotal()
+    End Sub
+
+    Private Sub ClientesBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientesBindingSource.CurrentChanged
+        ' Mono's BindingSource doesn't follow FK_Locacoes_Clientes under its parent BindingSource, as .NET's does.
+        If Me.ClientesBindingSource.Current IsNot Nothing Then Me.LocacoesBindingSource.DataSource = CType(Me.ClientesBindingSource.Current, DataRowView).CreateChildView("FK_Locacoes_Clientes")
+    End Sub
+
+    Private Sub LocacoesDataGridView_CellFormatting(ByVal sender As System.Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles LocacoesDataGridView.CellFormatting
+        ' Mono's DataGridViewComboBoxCell shows the stored ID, where .NET's shows its DisplayMember.
+        If e.ColumnIndex = 1 AndAlso Not IsDBNull(e.Value) AndAlso e.Value IsNot Nothing Then e.Value = Me.LocadoraDataSet.DVDs.FindBydvdID(e.Value).titulo
     End Sub
 
 End Class

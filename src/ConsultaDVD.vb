@@ -12,6 +12,9 @@ Public Class ConsultaDVD
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
+        ' Mono's DataGridView keeps the columns it matched on the first list it saw: bind it again.
+        Me.LocacoesDataGridView.DataSource = Nothing
+        Me.LocacoesDataGridView.DataSource = Me.LocacoesBindingSource
 
     End Sub
 
@@ -29,6 +32,16 @@ Public Class ConsultaDVD
         Me.DVDsBindingSource.EndEdit()
         Me.DVDsTableAdapter.Update(Me.LocadoraDataSet.DVDs)
 
+    End Sub
+
+    Private Sub DVDsBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DVDsBindingSource.CurrentChanged
+        ' Mono's BindingSource doesn't follow FK_Locacoes_DVDs under its parent BindingSource, as .NET's does.
+        If Me.DVDsBindingSource.Current IsNot Nothing Then Me.LocacoesBindingSource.DataSource = CType(Me.DVDsBindingSource.Current, DataRowView).CreateChildView("FK_Locacoes_DVDs")
+    End Sub
+
+    Private Sub LocacoesDataGridView_CellFormatting(ByVal sender As System.Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles LocacoesDataGridView.CellFormatting
+        ' Mono's DataGridViewComboBoxCell shows the stored ID, where .NET's shows its DisplayMember.
+        If e.ColumnIndex = 0 AndAlso Not IsDBNull(e.Value) AndAlso e.Value IsNot Nothing Then e.Value = Me.LocadoraDataSet.Clientes.FindByclienteID(e.Value).nome
     End Sub
 
 End Class

@@ -2,13 +2,26 @@ Public Class DVDs
 
     Private Sub DVDsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DVDsBindingNavigatorSaveItem.Click
         ' Commits the focused field's pending edit before the row is saved.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is a stub that validates nothing; ValidateChildren pushes every field.
+        Me.ValidateChildren()
         Me.DVDsBindingSource.EndEdit()
         Me.DVDsTableAdapter.Update(Me.LocadoraDataSet.DVDs)
 
     End Sub
 
+    Private Sub DVDsBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DVDsBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves Position on the old row, where .NET moves it to the new one.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.DVDsBindingSource(e.NewIndex), DataRowView).IsNew Then Me.DVDsBindingSource.Position = e.NewIndex
+    End Sub
+
+    Private Sub PrecoTextBox_Parse(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
+        ' Mono's Binding can't read back the currency text of the C2 format, as .NET's does.
+        Dim preco As Decimal
+        If Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Currency, Nothing, preco) Then e.Value = preco
+    End Sub
+
     Private Sub DVDs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf PrecoTextBox_Parse
         ' Categories load first so the combo can match each DVD's categoria.
         Me.CategoriasTableAdapter.Fill(Me.LocadoraDataSet.Categorias)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)

@@ -2,13 +2,26 @@ Public Class Locacoes
 
     Private Sub LocacoesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocacoesBindingNavigatorSaveItem.Click
         ' Validate commits the price box, which updates the row only on validation.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is a stub that validates nothing; ValidateChildren pushes every field.
+        Me.ValidateChildren()
         Me.LocacoesBindingSource.EndEdit()
         Me.LocacoesTableAdapter.Update(Me.LocadoraDataSet.Locacoes)
 
     End Sub
 
+    Private Sub LocacoesBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles LocacoesBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves Position on the old row, where .NET moves it to the new one.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.LocacoesBindingSource(e.NewIndex), DataRowView).IsNew Then Me.LocacoesBindingSource.Position = e.NewIndex
+    End Sub
+
+    Private Sub PrecoTextBox_Parse(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
+        ' Mono's Binding can't read back the currency text of the C2 format, as .NET's does.
+        Dim preco As Decimal
+        If Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Currency, Nothing, preco) Then e.Value = preco
+    End Sub
+
     Private Sub Locacoes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf PrecoTextBox_Parse
         ' Lookup lists fill first so the combo boxes can show saved IDs.
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)

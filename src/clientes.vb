@@ -3,10 +3,16 @@ Public Class Clientes
     Private Sub ClientesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientesBindingNavigatorSaveItem.Click
         ' Validate then EndEdit push the focused field's text and the open row edit into the table
         ' before Update.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is a stub that validates nothing; ValidateChildren pushes every field.
+        Me.ValidateChildren()
         Me.ClientesBindingSource.EndEdit()
         Me.ClientesTableAdapter.Update(Me.LocadoraDataSet.Clientes)
 
+    End Sub
+
+    Private Sub ClientesBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ClientesBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves Position on the old row, where .NET moves it to the new one.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.ClientesBindingSource(e.NewIndex), DataRowView).IsNew Then Me.ClientesBindingSource.Position = e.NewIndex
     End Sub
 
     Private Sub Clientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,0 +1,55 @@
+' The two rental look-ups, on data saved through the stand-in.
+Public Class ConsultaTests
+
+    Public Sub New()
+        UseAppConfig()
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaClienteTotalsTheSelectedClientsOwnRentals()
+        ' A deleted client earlier in the list leaves this one's ID past its list position plus one.
+        Dim gone = SaveCliente(Unique("Consulta Apagado"))
+        Dim nome = Unique("Consulta Cliente")
+        Dim cliente = SaveCliente(nome)
+        Dim ds As New locadoraDVD.locadoraDataSet
+        Dim adapter As New locadoraDVD.locadoraDataSetTableAdapters.ClientesTableAdapter
+        adapter.Fill(ds.Clientes)
+        ds.Clientes.FindByclienteID(gone).Delete()
+        adapter.Update(ds.Clientes)
+        Dim titulo = Unique("Consulta Filme")
+        Dim dvd = SaveDVD(titulo)
+        SaveLocacao(dvd, cliente, 7.25D)
+        SaveLocacao(dvd, cliente, 3.5D)
+        Dim form = locadoraDVD.My.MyProject.Forms.ConsultaCliente
+        form.Show()
+        Application.DoEvents()
+        form.ClientesComboBox.SelectedValue = cliente
+        Application.DoEvents()
+        Dim grid = form.LocacoesDataGridView
+        Dim total = form.lblTotal.Text
+        Dim rows = grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+        Dim shown = rows.Select(Function(r) CStr(r.Cells(1).FormattedValue)).ToList()
+        form.Close()
+        Assert.Equal(FormatCurrency(10.75D, 2), total)
+        Assert.Equal({titulo, titulo}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaDVDListsTheSelectedDVDsRentalsWithClientNames()
+        Dim ana = Unique("Consulta Ana")
+        Dim beto = Unique("Consulta Beto")
+        Dim dvd = SaveDVD(Unique("Consulta Filme"))
+        SaveLocacao(dvd, SaveCliente(ana), 4D)
+        SaveLocacao(dvd, SaveCliente(beto), 6D)
+        Dim form = locadoraDVD.My.MyProject.Forms.ConsultaDVD
+        form.Show()
+        Application.DoEvents()
+        form.DVDsComboBox.SelectedValue = dvd
+        Application.DoEvents()
+        Dim rows = form.LocacoesDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+        Dim shown = rows.Select(Function(r) CStr(r.Cells(0).FormattedValue)).ToList()
+        form.Close()
+        Assert.Equal({ana, beto}, shown)
+    End Sub
+
+End Class
