@@ -9,6 +9,11 @@ Public Class Locacoes
 
     End Sub
 
+    Private Sub BindingNavigatorItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click
+        ' Mono's BindingNavigator moves or adds without first validating the field being edited, as .NET's does.
+        Me.ValidateChildren()
+    End Sub
+
     Private Sub LocacoesBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles LocacoesBindingSource.ListChanged
         ' Mono's BindingSource.AddNew leaves Position on the old row, where .NET moves it to the new one.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.LocacoesBindingSource(e.NewIndex), DataRowView).IsNew Then Me.LocacoesBindingSource.Position = e.NewIndex
