@@ -6,6 +6,8 @@ Public Class Categorias
         Me.ValidateChildren()
         Me.CategoriasBindingSource.EndEdit()
         Me.CategoriasTableAdapter.Update(Me.LocadoraDataSet.Categorias)
+        ' Mono's bound controls don't show what Update read back, such as the new ID, as .NET's do.
+        Me.CategoriasBindingSource.ResetBindings(False)
 
     End Sub
     

@@ -6,6 +6,8 @@ Public Class DVDs
         Me.ValidateChildren()
         Me.DVDsBindingSource.EndEdit()
         Me.DVDsTableAdapter.Update(Me.LocadoraDataSet.DVDs)
+        ' Mono's bound controls don't show what Update read back, such as the new ID, as .NET's do.
+        Me.DVDsBindingSource.ResetBindings(False)
 
     End Sub
 

@@ -6,6 +6,8 @@ Public Class Locacoes
         Me.ValidateChildren()
         Me.LocacoesBindingSource.EndEdit()
         Me.LocacoesTableAdapter.Update(Me.LocadoraDataSet.Locacoes)
+        ' Mono's bound controls don't show what Update read back, such as the new ID, as .NET's do.
+        Me.LocacoesBindingSource.ResetBindings(False)
 
     End Sub
 

@@ -7,6 +7,8 @@ Public Class Clientes
         Me.ValidateChildren()
         Me.ClientesBindingSource.EndEdit()
         Me.ClientesTableAdapter.Update(Me.LocadoraDataSet.Clientes)
+        ' Mono's bound controls don't show what Update read back, such as the new ID, as .NET's do.
+        Me.ClientesBindingSource.ResetBindings(False)
 
     End Sub
 

@@ -11,6 +11,13 @@ Public Class RegisterTests
     <Fact>
     Public Sub ClientesSavesANewClient()
         Dim nome = Unique("Registro Bruno")
+        ' A client deleted from the end makes the database's next ID differ from the DataSet's.
+        Dim gone As New locadoraDVD.locadoraDataSet
+        Dim adapter As New ClientesTableAdapter
+        Dim apagado = gone.Clientes.AddClientesRow("", Unique("Registro Apagado"), "", "", "", "")
+        adapter.Update(gone.Clientes)
+        apagado.Delete()
+        adapter.Update(gone.Clientes)
         Dim form = locadoraDVD.My.MyProject.Forms.Clientes
         form.Show()
         Application.DoEvents()
@@ -22,11 +29,13 @@ Public Class RegisterTests
         form.CidadeTextBox.Text = "Olinda"
         form.TelefoneMaskedTextBox.Text = "8132221111"
         form.ClientesBindingNavigatorSaveItem.PerformClick()
+        Dim shownID = form.ClienteIDTextBox.Text
         form.Close()
-        Dim saved = New ClientesTableAdapter().GetData().Cast(Of locadoraDVD.locadoraDataSet.ClientesRow)().Single(Function(c) c.nome = nome)
+        Dim saved = adapter.GetData().Cast(Of locadoraDVD.locadoraDataSet.ClientesRow)().Single(Function(c) c.nome = nome)
         Assert.Equal("987-654-321-00", saved.cpf)
         Assert.Equal("(81) 3222-1111", saved.telefone)
         Assert.Equal("Olinda", saved.cidade)
+        Assert.Equal(saved.clienteID.ToString(), shownID)
     End Sub
 
     <Fact>
