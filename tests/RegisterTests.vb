@@ -79,10 +79,12 @@ Public Class RegisterTests
         form.PrecoTextBox.Text = (12.5D).ToString("C2")
         form.QuantidadeTextBox.Text = "3"
         form.DVDsBindingNavigatorSaveItem.PerformClick()
+        Dim shownPreco = form.PrecoTextBox.Text
         form.Close()
         Dim saved = New DVDsTableAdapter().GetData().Cast(Of locadoraDVD.locadoraDataSet.DVDsRow)().Single(Function(d) d.titulo = titulo)
         Assert.Equal(categoria.categoriaID, saved.categoria)
         Assert.Equal(12.5D, saved.preco)
+        Assert.Equal((12.5D).ToString("C2"), shownPreco)
         Assert.Equal(3, saved.quantidade)
     End Sub
 
