@@ -12,6 +12,8 @@ Public Class ConsultaCliente
         ' Mono's DataGridView keeps the columns it matched on the first list it saw: bind it again.
         Me.LocacoesDataGridView.DataSource = Nothing
         Me.LocacoesDataGridView.DataSource = Me.LocacoesBindingSource
+        ' Mono's ComboBox doesn't follow the filled list's position, as .NET's does.
+        Me.ClientesComboBox.SelectedIndex = Me.ClientesBindingSource.Position
         consultaValorTotal()
     End Sub
     Private Sub consultaValorTotal()
