@@ -9,9 +9,6 @@ Public Class ConsultaCliente
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)
-        ' Mono's DataGridView keeps the columns it matched on the first list it saw: bind it again.
-        Me.LocacoesDataGridView.DataSource = Nothing
-        Me.LocacoesDataGridView.DataSource = Me.LocacoesBindingSource
         ' Mono's ComboBox doesn't follow the filled list's position, as .NET's does.
         Me.ClientesComboBox.SelectedIndex = Me.ClientesBindingSource.Position
         consultaValorTotal()
@@ -33,7 +30,12 @@ Public Class ConsultaCliente
 
     Private Sub ClientesBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientesBindingSource.CurrentChanged
         ' Mono's BindingSource doesn't follow FK_Locacoes_Clientes under its parent BindingSource, as .NET's does.
-        If Me.ClientesBindingSource.Current IsNot Nothing Then Me.LocacoesBindingSource.DataSource = CType(Me.ClientesBindingSource.Current, DataRowView).CreateChildView("FK_Locacoes_Clientes")
+        ' Mono's DataGridView keeps the columns it matched on the first list it saw, and fails on a list
+        ' swapped under it: it lets go of the list while the rentals change.
+        If Me.ClientesBindingSource.Current Is Nothing Then Return
+        Me.LocacoesDataGridView.DataSource = Nothing
+        Me.LocacoesBindingSource.DataSource = CType(Me.ClientesBindingSource.Current, DataRowView).CreateChildView("FK_Locacoes_Clientes")
+        Me.LocacoesDataGridView.DataSource = Me.LocacoesBindingSource
     End Sub
 
     Private Sub LocacoesDataGridView_CellFormatting(ByVal sender As System.Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles LocacoesDataGridView.CellFormatting

@@ -12,9 +12,8 @@ Public Class ConsultaDVD
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
-        ' Mono's DataGridView keeps the columns it matched on the first list it saw: bind it again.
-        Me.LocacoesDataGridView.DataSource = Nothing
-        Me.LocacoesDataGridView.DataSource = Me.LocacoesBindingSource
+        ' Mono's grid doesn't follow this refill of the rentals it lists: list them again.
+        DVDsBindingSource_CurrentChanged(Me, EventArgs.Empty)
 
     End Sub
 
@@ -36,7 +35,12 @@ Public Class ConsultaDVD
 
     Private Sub DVDsBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DVDsBindingSource.CurrentChanged
         ' Mono's BindingSource doesn't follow FK_Locacoes_DVDs under its parent BindingSource, as .NET's does.
-        If Me.DVDsBindingSource.Current IsNot Nothing Then Me.LocacoesBindingSource.DataSource = CType(Me.DVDsBindingSource.Current, DataRowView).CreateChildView("FK_Locacoes_DVDs")
+        ' Mono's DataGridView keeps the columns it matched on the first list it saw, and fails on a list
+        ' swapped under it: it lets go of the list while the rentals change.
+        If Me.DVDsBindingSource.Current Is Nothing Then Return
+        Me.LocacoesDataGridView.DataSource = Nothing
+        Me.LocacoesBindingSource.DataSource = CType(Me.DVDsBindingSource.Current, DataRowView).CreateChildView("FK_Locacoes_DVDs")
+        Me.LocacoesDataGridView.DataSource = Me.LocacoesBindingSource
     End Sub
 
     Private Sub LocacoesDataGridView_CellFormatting(ByVal sender As System.Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles LocacoesDataGridView.CellFormatting

@@ -41,9 +41,16 @@ Public Class ConsultaTests
         Dim dvd = SaveDVD(Unique("Consulta Filme"))
         SaveLocacao(dvd, SaveCliente(ana), 4D)
         SaveLocacao(dvd, SaveCliente(beto), 6D)
+        ' Chosen first, with the grid's current cell on a row past the end of the next list.
+        Dim other = SaveDVD(Unique("Consulta Outro"))
+        For Each preco In {1D, 2D, 3D}
+            SaveLocacao(other, SaveCliente(Unique("Consulta Outro")), preco)
+        Next
         Dim form = locadoraDVD.My.MyProject.Forms.ConsultaDVD
         form.Show()
         Application.DoEvents()
+        form.DVDsComboBox.SelectedValue = other
+        form.LocacoesDataGridView.CurrentCell = form.LocacoesDataGridView.Rows(2).Cells(0)
         form.DVDsComboBox.SelectedValue = dvd
         Application.DoEvents()
         Dim rows = form.LocacoesDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
