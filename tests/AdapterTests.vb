@@ -58,4 +58,17 @@ Public Class AdapterTests
         Assert.Null(fresh.Locacoes.FindBylocacaoID(row.locacaoID))
     End Sub
 
+    <Fact>
+    Public Sub ClientWithRentalsCannotBeDeleted()
+        Dim id = SaveCliente(Unique("Adapter Devedor"))
+        SaveLocacao(SaveDVD(Unique("Adapter Filme")), id, 3D)
+        Dim ds As New locadoraDVD.locadoraDataSet
+        Dim adapter As New ClientesTableAdapter
+        adapter.Fill(ds.Clientes)
+        ds.Clientes.FindByclienteID(id).Delete()
+        Assert.Throws(Of SqlClient.SqlException)(Sub() adapter.Update(ds.Clientes))
+        adapter.Fill(ds.Clientes)
+        Assert.NotNull(ds.Clientes.FindByclienteID(id))
+    End Sub
+
 End Class
