@@ -21,20 +21,9 @@ Public Class DVDs
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.DVDsBindingSource(e.NewIndex), DataRowView).IsNew Then Me.DVDsBindingSource.Position = e.NewIndex
     End Sub
 
-    Private Sub PrecoTextBox_Format(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
-        ' Mono's Binding doesn't apply the C2 format string, as .NET's does.
-        If TypeOf e.Value Is Decimal Then e.Value = CDec(e.Value).ToString("C2")
-    End Sub
-
-    Private Sub PrecoTextBox_Parse(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
-        ' Mono's Binding can't read back the currency text of the C2 format, as .NET's does.
-        Dim preco As Decimal
-        If Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Currency, Nothing, preco) Then e.Value = preco
-    End Sub
-
     Private Sub DVDs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf PrecoTextBox_Parse
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf PrecoTextBox_Format
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
         ' Categories load first so the combo can match each DVD's categoria.
         Me.CategoriasTableAdapter.Fill(Me.LocadoraDataSet.Categorias)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)

@@ -21,20 +21,9 @@ Public Class Locacoes
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.LocacoesBindingSource(e.NewIndex), DataRowView).IsNew Then Me.LocacoesBindingSource.Position = e.NewIndex
     End Sub
 
-    Private Sub PrecoTextBox_Format(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
-        ' Mono's Binding doesn't apply the C2 format string, as .NET's does.
-        If TypeOf e.Value Is Decimal Then e.Value = CDec(e.Value).ToString("C2")
-    End Sub
-
-    Private Sub PrecoTextBox_Parse(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
-        ' Mono's Binding can't read back the currency text of the C2 format, as .NET's does.
-        Dim preco As Decimal
-        If Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Currency, Nothing, preco) Then e.Value = preco
-    End Sub
-
     Private Sub Locacoes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf PrecoTextBox_Parse
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf PrecoTextBox_Format
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
         ' Lookup lists fill first so the combo boxes can show saved IDs.
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)
