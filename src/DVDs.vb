@@ -24,6 +24,7 @@ Public Class DVDs
     Private Sub DVDs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
         AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
+        AddHandler Me.QuantidadeTextBox.DataBindings("Text").Parse, AddressOf ParseVazio
         ' Categories load first so the combo can match each DVD's categoria.
         Me.CategoriasTableAdapter.Fill(Me.LocadoraDataSet.Categorias)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)

@@ -21,9 +21,17 @@ Public Class Locacoes
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.LocacoesBindingSource(e.NewIndex), DataRowView).IsNew Then Me.LocacoesBindingSource.Position = e.NewIndex
     End Sub
 
+    Private Sub DataBinding_Format(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
+        ' Mono's Binding throws on a new row's empty date and stops refreshing the boxes bound after it (the price);
+        ' .NET's reports it and goes on, leaving the picker's date, which is the one saved.
+        If e.Value Is DBNull.Value Then e.Value = CType(CType(sender, Binding).Control, DateTimePicker).Value
+    End Sub
+
     Private Sub Locacoes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
         AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
+        AddHandler Me.DatalocacaoDateTimePicker.DataBindings("Value").Format, AddressOf DataBinding_Format
+        AddHandler Me.DatadevolucaoDateTimePicker.DataBindings("Value").Format, AddressOf DataBinding_Format
         ' Lookup lists fill first so the combo boxes can show saved IDs.
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)

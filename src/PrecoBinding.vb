@@ -8,6 +8,12 @@ Module PrecoBinding
 
     Public Sub ParsePreco(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
         Dim preco As Decimal
-        If Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Currency, Nothing, preco) Then e.Value = preco
+        If Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Currency, Nothing, preco) Then e.Value = preco Else ParseVazio(sender, e)
+    End Sub
+
+    ' Mono's Binding doesn't turn an empty number box into the column's DBNull, as .NET's does,
+    ' and won't let the focus leave the box: DVDs' quantidade box also hands its binding this handler.
+    Public Sub ParseVazio(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "" Then e.Value = DBNull.Value
     End Sub
 End Module

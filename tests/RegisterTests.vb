@@ -70,10 +70,13 @@ Public Class RegisterTests
         Dim categorias As New locadoraDVD.locadoraDataSet
         Dim categoria = categorias.Categorias.AddCategoriasRow(Unique("Registro Drama"))
         Call New CategoriasTableAdapter().Update(categorias.Categorias)
+        SaveDVD(Unique("Registro Anterior"))
         Dim form = locadoraDVD.My.MyProject.Forms.DVDs
         form.Show()
         Application.DoEvents()
         form.BindingNavigatorAddNewItem.PerformClick()
+        ' A new row's empty number boxes let the focus go, as on .NET.
+        Assert.True(form.ValidateChildren())
         form.CategoriaComboBox.SelectedValue = categoria.categoriaID
         form.TituloTextBox.Text = titulo
         form.PrecoTextBox.Text = (12.5D).ToString("C2")
@@ -92,10 +95,14 @@ Public Class RegisterTests
     Public Sub LocacoesSavesDvdClientDatesAndPrice()
         Dim cliente = SaveCliente(Unique("Registro Locatario"))
         Dim dvd = SaveDVD(Unique("Registro Alugado"))
+        SaveLocacao(dvd, SaveCliente(Unique("Registro Anterior")), 3.5D)
         Dim form = locadoraDVD.My.MyProject.Forms.Locacoes
         form.Show()
         Application.DoEvents()
         form.BindingNavigatorAddNewItem.PerformClick()
+        ' The new rental's price box is empty, not the previous rental's, and can be left empty.
+        Assert.Equal("", form.PrecoTextBox.Text)
+        Assert.True(form.ValidateChildren())
         form.DvdIDComboBox.SelectedValue = dvd
         form.ClienteIDComboBox.SelectedValue = cliente
         form.DatalocacaoDateTimePicker.Value = #12/10/2026 9:30:00 AM#
