@@ -1,5 +1,13 @@
 Public Class DVDs
 
+    Public Sub New()
+        ' The bindings get their handlers here, once: Load runs again each time the menu reopens the form.
+        InitializeComponent()
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
+        AddHandler Me.QuantidadeTextBox.DataBindings("Text").Parse, AddressOf ParseVazio
+    End Sub
+
     Private Sub DVDsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DVDsBindingNavigatorSaveItem.Click
         ' Commits the focused field's pending edit before the row is saved.
         ' Mono's ContainerControl.Validate is a stub that validates nothing; ValidateChildren pushes every field.
@@ -22,9 +30,6 @@ Public Class DVDs
     End Sub
 
     Private Sub DVDs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
-        AddHandler Me.QuantidadeTextBox.DataBindings("Text").Parse, AddressOf ParseVazio
         ' Categories load first so the combo can match each DVD's categoria.
         Me.CategoriasTableAdapter.Fill(Me.LocadoraDataSet.Categorias)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)

@@ -1,5 +1,14 @@
 Public Class Locacoes
 
+    Public Sub New()
+        ' The bindings get their handlers here, once: Load runs again each time the menu reopens the form.
+        InitializeComponent()
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
+        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
+        AddHandler Me.DatalocacaoDateTimePicker.DataBindings("Value").Format, AddressOf DataBinding_Format
+        AddHandler Me.DatadevolucaoDateTimePicker.DataBindings("Value").Format, AddressOf DataBinding_Format
+    End Sub
+
     Private Sub LocacoesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocacoesBindingNavigatorSaveItem.Click
         ' Validate commits the price box, which updates the row only on validation.
         ' Mono's ContainerControl.Validate is a stub that validates nothing; ValidateChildren pushes every field.
@@ -28,10 +37,6 @@ Public Class Locacoes
     End Sub
 
     Private Sub Locacoes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Parse, AddressOf ParsePreco
-        AddHandler Me.PrecoTextBox.DataBindings("Text").Format, AddressOf FormatPreco
-        AddHandler Me.DatalocacaoDateTimePicker.DataBindings("Value").Format, AddressOf DataBinding_Format
-        AddHandler Me.DatadevolucaoDateTimePicker.DataBindings("Value").Format, AddressOf DataBinding_Format
         ' Lookup lists fill first so the combo boxes can show saved IDs.
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)
