@@ -14,7 +14,8 @@ Public Class ConsultaCliente
         consultaValorTotal()
     End Sub
     Private Sub consultaValorTotal()
-        ' Position is -1 when there are no customers; the total label then stays empty.
+        ' Position is -1 when there are no customers; the total label is then left empty.
+        lblTotal.Text = ""
         If ClientesBindingSource.Position > -1 Then
             Dim intID As Int32
             ClientesBindingSource.Position = ClientesComboBox.SelectedIndex

@@ -35,6 +35,47 @@ Public Class ConsultaTests
     End Sub
 
     <Fact>
+    Public Sub ConsultaClienteShownAgainWithNoClientLeftShowsNoTotal()
+        Dim cliente = SaveCliente(Unique("Consulta Ultimo"))
+        SaveLocacao(SaveDVD(Unique("Consulta Filme")), cliente, 5D)
+        ' The menu shows the same form each time, and its Load fills it again.
+        Dim form = locadoraDVD.My.MyProject.Forms.ConsultaCliente
+        Dim totals As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   If totals.Count = 0 Then form.ClientesComboBox.SelectedValue = cliente
+                                   totals.Add(form.lblTotal.Text)
+                                   form.Close()
+                               End Sub
+        timer.Start()
+        form.ShowDialog()
+        form.LocacoesTableAdapter = New NoLocacoesTableAdapter
+        form.ClientesTableAdapter = New NoClientesTableAdapter
+        timer.Start()
+        form.ShowDialog()
+        form.Dispose()
+        Assert.Equal({FormatCurrency(5D, 2), ""}, totals)
+    End Sub
+
+    ' The database once every client, and first their rentals, is deleted.
+    Private Class NoLocacoesTableAdapter
+        Inherits locadoraDVD.locadoraDataSetTableAdapters.LocacoesTableAdapter
+        Public Overrides Function Fill(ByVal dataTable As locadoraDVD.locadoraDataSet.LocacoesDataTable) As Integer
+            dataTable.Clear()
+            Return 0
+        End Function
+    End Class
+
+    Private Class NoClientesTableAdapter
+        Inherits locadoraDVD.locadoraDataSetTableAdapters.ClientesTableAdapter
+        Public Overrides Function Fill(ByVal dataTable As locadoraDVD.locadoraDataSet.ClientesDataTable) As Integer
+            dataTable.Clear()
+            Return 0
+        End Function
+    End Class
+
+    <Fact>
     Public Sub ConsultaDVDListsTheSelectedDVDsRentalsWithClientNames()
         Dim ana = Unique("Consulta Ana")
         Dim beto = Unique("Consulta Beto")
