@@ -28,7 +28,7 @@ Partial Class Menu
         Me.LocaçãoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ConsultaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ConsultaLocaçaoPorClienteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.LocaçãoPorNomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LocaçãoPorDVDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SairToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -84,7 +84,7 @@ Partial Class Menu
         '
         'ConsultaToolStripMenuItem
         '
-        Me.ConsultaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConsultaLocaçaoPorClienteToolStripMenuItem, Me.LocaçãoPorNomeToolStripMenuItem})
+        Me.ConsultaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConsultaLocaçaoPorClienteToolStripMenuItem, Me.LocaçãoPorDVDToolStripMenuItem})
         Me.ConsultaToolStripMenuItem.Name = "ConsultaToolStripMenuItem"
         Me.ConsultaToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
         Me.ConsultaToolStripMenuItem.Text = "Consultas"
@@ -95,11 +95,11 @@ Partial Class Menu
         Me.ConsultaLocaçaoPorClienteToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
         Me.ConsultaLocaçaoPorClienteToolStripMenuItem.Text = "Locação por Cliente"
         '
-        'LocaçãoPorNomeToolStripMenuItem
+        'LocaçãoPorDVDToolStripMenuItem
         '
-        Me.LocaçãoPorNomeToolStripMenuItem.Name = "LocaçãoPorNomeToolStripMenuItem"
-        Me.LocaçãoPorNomeToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
-        Me.LocaçãoPorNomeToolStripMenuItem.Text = "Locação por DVD"
+        Me.LocaçãoPorDVDToolStripMenuItem.Name = "LocaçãoPorDVDToolStripMenuItem"
+        Me.LocaçãoPorDVDToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
+        Me.LocaçãoPorDVDToolStripMenuItem.Text = "Locação por DVD"
         '
         'SairToolStripMenuItem
         '
@@ -132,6 +132,6 @@ Partial Class Menu
     Friend WithEvents ConsultaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConsultaLocaçaoPorClienteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LocaçãoPorNomeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LocaçãoPorDVDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CategoriasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

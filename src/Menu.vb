@@ -23,9 +23,7 @@ Public Class Menu
         ConsultaCliente.ShowDialog()
     End Sub
 
-    Private Sub LocaçãoPorNomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocaçãoPorNomeToolStripMenuItem.Click
-        ' Despite its name, this item's caption is "Locação por DVD", so it opens the rental
-        ' lookup by DVD.
+    Private Sub LocaçãoPorDVDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocaçãoPorDVDToolStripMenuItem.Click
         ConsultaDVD.ShowDialog()
     End Sub
 
