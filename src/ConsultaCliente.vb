@@ -5,7 +5,7 @@ Public Class ConsultaCliente
 
     End Sub
 
-    Private Sub Consultas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ConsultaCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DVDsTableAdapter.Fill(Me.LocadoraDataSet.DVDs)
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)

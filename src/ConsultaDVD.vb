@@ -4,7 +4,7 @@ Public Class ConsultaDVD
     ''' The grid lists only the selected DVD's rentals, because LocacoesBindingSource follows the
     ''' FK_Locacoes_DVDs relation under DVDsBindingSource.
     ''' </summary>
-    Private Sub ConsultaNome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ConsultaDVD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Clientes is filled so the client column can turn each clienteID into a nome.
         Me.ClientesTableAdapter.Fill(Me.LocadoraDataSet.Clientes)
         Me.LocacoesTableAdapter.Fill(Me.LocadoraDataSet.Locacoes)
